@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton13 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton14 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FastTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CharacterCountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LeftToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RightToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CentreToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BulletPointsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorDialog2 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ToolStripButton15 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents UndoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CutToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CharacterCountToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LeftToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CentreToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RightToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton16 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton17 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton18 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BulletPointsToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileSystemWatcher2 As System.IO.FileSystemWatcher
+    Friend WithEvents FindToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindReplaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintDialogArray1 As Microsoft.VisualBasic.Compatibility.VB6.PrintDialogArray
+    Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripButton
+End Class
