@@ -38,12 +38,16 @@ Partial Public Class Form1
     Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents player As System.Media.SoundPlayer
 
+    ' The file the document was last opened from or saved to; empty for a new document.
+    Private currentFile As String = ""
+    ' The character offset where the next printed page starts.
+    Private checkPrint As Integer
+
     Public Function print(ByVal charfrom As Integer, ByVal Charto As Integer, ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Integer
-
-
+        Return RichTextBox1.Print(charfrom, Charto, e)
     End Function
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The selection margin lets users click to the left of a line to select the whole line.
         RichTextBox1.ShowSelectionMargin = True
         RichTextBox1.AllowDrop = True
@@ -89,7 +93,7 @@ Partial Public Class Form1
         MsgBox("Go To www.texteditor-help.example and then Click on Help!", MsgBoxStyle.Information)
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         ' Play returns at once and plays in the background, so the message box shows during
         ' playback and closing it does not stop the sound.
         player.Stream = My.Resources.Audio_Help
@@ -184,7 +188,7 @@ Partial Public Class Form1
 
         ' If the file name is empty, show the save as dialog
         If currentFile = "" Then
-            SaveAsToolStripMenuItem1_Click(Me, e)
+            SaveAsToolStripMenuItem1_Click(Me, EventArgs.Empty)
             Exit Sub
 
             ' Else, if the file path already exists then save the RichTextBox1 text
@@ -281,10 +285,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
-        Form4.Show()
+        Form3.Show()
     End Sub
 
-    Private Sub InsertPictureToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InsertPictureToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertPictureToolStripMenuItem.Click
         ' Configure the OpenFileDialog1 to pick only image files
         OpenFileDialog1.Title = "Insert Image"
         OpenFileDialog1.DefaultExt = "rtf"
@@ -317,23 +321,36 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ColourOfTextToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ColourOfTextToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColourOfTextToolStripMenuItem1.Click
         If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
             ' ForeColor applies to the whole control rather than to the selected text.
             RichTextBox1.ForeColor = ColorDialog1.Color
         End If
     End Sub
 
-    Private Sub ConvertCmToInchesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConvertCmToInchesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertCmToInchesToolStripMenuItem.Click
         Form5.Show()
     End Sub
 
 
-    Private Sub DiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiceToolStripMenuItem.Click
         Form6.Show()
     End Sub
 
     Private Sub NewToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem1.Click
         NewFile()
+    End Sub
+
+    Private Sub SaveAsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem1.Click
+        SaveFileDialog1.Title = "Fast Text - Save File"
+        SaveFileDialog1.Filter = "Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
+        If (SaveFileDialog1.ShowDialog() = DialogResult.OK) Then
+            currentFile = SaveFileDialog1.FileName
+            SaveFile()
+        End If
+    End Sub
+
+    Private Sub FastTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FastTextToolStripMenuItem.Click
+        Form10.Show()
     End Sub
 End Class
