@@ -1,0 +1,73 @@
+''' <summary>New, Open, Save, Save As and Print of Form1.</summary>
+Public Class FileTests
+    Inherits UiTest
+
+    <Fact>
+    Public Sub NewClearsTheDocument()
+        Editor.RichTextBox1.Text = "old text"
+        Editor.RichTextBox1.Modified = False
+        Click(Editor.NewToolStripButton1)
+        Assert.Equal("", Editor.RichTextBox1.Text)
+        Assert.Equal("Fast Text: New Document", Editor.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OpenReadsRichTextAndPlainText()
+        Dim rtf As String = Write("a.rtf", "{\rtf1\ansi {\b bold} plain}")
+        Dim shown As List(Of String) = Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(rtf))
+        Assert.Equal("Would you like to save?", shown(0))
+        Assert.Equal("bold plain", Editor.RichTextBox1.Text)
+        Assert.Equal("Fast Text: " & rtf, Editor.Text)
+        Dim txt As String = Write("b.txt", "{\rtf1 shown as it is}")
+        Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(txt))
+        Assert.Equal("{\rtf1 shown as it is}", Editor.RichTextBox1.Text)
+        Assert.False(Editor.RichTextBox1.Modified)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesRichTextOrPlainTextByExtension()
+        For Each name As String In {"c.rtf", "d.txt"}
+            Dim file As String = Write(name, "{\rtf1 x}")
+            Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+            Editor.RichTextBox1.Text = "saved words"
+            Click(Editor.SaveToolStripButton1)
+            Dim written As String = System.IO.File.ReadAllText(file)
+            If name.EndsWith(".rtf") Then
+                Assert.StartsWith("{\rtf", written)
+                Assert.Contains("saved words", written)
+            Else
+                Assert.Equal("saved words", written)
+            End If
+            Assert.Equal("Fast Text " & file, Editor.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SaveOfANewDocumentAsksForANameThroughSaveAs()
+        Dim file As String = Path.Combine(Folder, "e.txt")
+        Editor.RichTextBox1.Text = "first"
+        Click(Editor.SaveToolStripButton1, Dialogs.Choose(file))
+        Assert.Equal("first", System.IO.File.ReadAllText(file))
+        Dim other As String = Path.Combine(Folder, "f.txt")
+        Click(Editor.SaveAsToolStripMenuItem1, Dialogs.Choose(other))
+        Assert.Equal("first", System.IO.File.ReadAllText(other))
+        Assert.Equal("Fast Text " & other, Editor.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PrintPagesThroughALongDocument()
+        Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
+        Dim before As Integer = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs).Length, 0)
+        Dim pages As New List(Of Integer)
+        AddHandler Editor.PrintDocument1.PrintPage, Sub(sender, e) pages.Add(pages.Count + 1)
+        Editor.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 100).Select(Function(i) "Line " & i))
+        Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
+        Assert.Equal({1, 2}, pages)
+        Dim waited As Integer = 0
+        Do While waited < 100 AndAlso (Not Directory.Exists(pdfs) OrElse Directory.GetFiles(pdfs).Length = before)
+            Threading.Thread.Sleep(100)
+            waited += 1
+        Loop
+        Assert.True(Directory.GetFiles(pdfs).Length > before, "no PDF from the printer stand-in")
+    End Sub
+End Class

@@ -1,0 +1,63 @@
+''' <summary>The converter, the dice and the Regestry System, opened from Form1's Tools menu.</summary>
+Public Class ToolsTests
+    Inherits UiTest
+
+    Private Function Opened(Of T As Form)(ByVal item As ToolStripItem) As T
+        Click(item)
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    <Fact>
+    Public Sub ConvertCmToInches()
+        Dim converter As Form5 = Opened(Of Form5)(Editor.ConvertCmToInchesToolStripMenuItem)
+        converter.TextBox1.Text = "12.7"
+        converter.Button1.PerformClick()
+        Assert.Equal("5 Inches", converter.Label1.Text)
+        converter.TextBox1.Text = ""
+        converter.Button1.PerformClick()
+        Assert.Equal("0 Inches", converter.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DiceRollsOneToSix()
+        Dim dice As Form6 = Opened(Of Form6)(Editor.DiceToolStripMenuItem)
+        Dim rolls As New HashSet(Of String)
+        For i As Integer = 1 To 100
+            dice.Button1.PerformClick()
+            rolls.Add(dice.Label1.Text)
+        Next
+        Assert.Equal({"1", "2", "3", "4", "5", "6"}, rolls.OrderBy(Function(r) r))
+    End Sub
+
+    <Fact>
+    Public Sub RegestryClearsSavesAndOpensThePupilBoxes()
+        Dim register As Form10 = Opened(Of Form10)(Editor.FastTextToolStripMenuItem)
+        Dim boxes As List(Of RichTextBox) = Dialogs.Controls(Of RichTextBox)(register)
+        Assert.Equal(32, boxes.Count)
+        For Each box As RichTextBox In boxes
+            box.Text = box.Name
+        Next
+        register.NewToolStripButton.PerformClick()
+        Assert.All(boxes, Sub(box) Assert.Equal("", box.Text))
+        ' Each box in turn writes the same file, so the file holds the last box's text.
+        register.RichTextBox32.Text = "Ann"
+        Dim file As String = Path.Combine(Folder, "class.FTR")
+        Using New Dialogs(Dialogs.Choose(file))
+            register.SaveToolStripButton.PerformClick()
+        End Using
+        Assert.Equal("Ann", System.IO.File.ReadAllText(file).TrimEnd())
+        register.NewToolStripButton.PerformClick()
+        Using New Dialogs(Dialogs.Choose(file))
+            register.OpenToolStripButton.PerformClick()
+        End Using
+        Assert.All(boxes, Sub(box) Assert.Equal("Ann", box.Text.TrimEnd()))
+    End Sub
+
+    <Fact>
+    Public Sub RegestryDoubleClickMarksPresent()
+        Dim register As Form10 = Opened(Of Form10)(Editor.FastTextToolStripMenuItem)
+        Dim raise As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        raise.Invoke(register.ComboBox16, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        Assert.Equal("P", register.ComboBox16.Text)
+    End Sub
+End Class

@@ -1,0 +1,42 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A Form1 created and shown as My.Application does, a folder for the files a test writes, and
+''' every form closed again at the end.
+''' </summary>
+Public MustInherit Class UiTest
+    Implements IDisposable
+
+    Friend ReadOnly Editor As New Form1()
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "fasttext-" & Guid.NewGuid().ToString("N"))
+
+    Protected Sub New()
+        Directory.CreateDirectory(Folder)
+        ' Mono's file dialogs fall back to the Desktop folder, and refuse every name when it is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+        Editor.Show()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the item, answering the dialogs it opens in turn; returns what they said.</summary>
+    Friend Function Click(ByVal item As ToolStripItem, ByVal ParamArray answers As Action(Of Form)()) As List(Of String)
+        Using dialogs As New Dialogs(answers)
+            item.PerformClick()
+            Application.DoEvents()
+            Return dialogs.Shown
+        End Using
+    End Function
+
+    Protected Function Write(ByVal name As String, ByVal text As String) As String
+        Dim file As String = Path.Combine(Folder, name)
+        System.IO.File.WriteAllText(file, text)
+        Return file
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            open.Dispose()
+        Next
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
