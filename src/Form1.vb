@@ -77,15 +77,15 @@ Partial Public Class Form1
         printdocpge()
     End Sub
 
-    Private Sub CutToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripButton1.Click
+    Private Sub CutToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripButton1.Click, CutToolStripMenuItem2.Click
         cutText()
     End Sub
 
-    Private Sub CopyToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton1.Click
+    Private Sub CopyToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton1.Click, CopyToolStripMenuItem2.Click
         copyText()
     End Sub
 
-    Private Sub PasteToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripButton1.Click
+    Private Sub PasteToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripButton1.Click, PasteToolStripMenuItem2.Click
         pasteText()
     End Sub
 
@@ -268,15 +268,15 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
+    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click, UndoToolStripMenuItem2.Click
         RichTextBox1.Undo()
     End Sub
 
-    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
+    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click, RedoToolStripMenuItem2.Click
         RichTextBox1.Redo()
     End Sub
 
-    Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
+    Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click, ToolStripProgressBar1.Click
         ToolStripProgressBar1.Visible = False
     End Sub
 
@@ -288,7 +288,7 @@ Partial Public Class Form1
         Form3.Show()
     End Sub
 
-    Private Sub InsertPictureToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertPictureToolStripMenuItem.Click
+    Private Sub InsertPictureToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertPictureToolStripMenuItem.Click, ToolStripButton15.Click
         ' Configure the OpenFileDialog1 to pick only image files
         OpenFileDialog1.Title = "Insert Image"
         OpenFileDialog1.DefaultExt = "rtf"
@@ -321,7 +321,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ColourOfTextToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColourOfTextToolStripMenuItem1.Click
+    Private Sub ColourOfTextToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColourOfTextToolStripMenuItem1.Click, ToolStripButton21.Click
         If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
             ' ForeColor applies to the whole control rather than to the selected text.
             RichTextBox1.ForeColor = ColorDialog1.Color
@@ -352,5 +352,115 @@ Partial Public Class Form1
 
     Private Sub FastTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FastTextToolStripMenuItem.Click
         Form10.Show()
+    End Sub
+
+    Private Sub CharacterCountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CharacterCountToolStripMenuItem.Click, CharacterCountToolStripMenuItem1.Click, Label4.Click
+        MsgBox("Characters: " & RichTextBox1.TextLength, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
+        Label4.Text = "Characters: " & RichTextBox1.TextLength
+    End Sub
+
+    Private Sub LeftToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeftToolStripMenuItem1.Click, LeftToolStripMenuItem2.Click, ToolStripButton16.Click
+        RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
+    End Sub
+
+    Private Sub CentreToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CentreToolStripMenuItem1.Click, CentreToolStripMenuItem2.Click, ToolStripButton17.Click
+        RichTextBox1.SelectionAlignment = HorizontalAlignment.Center
+    End Sub
+
+    Private Sub RightToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightToolStripMenuItem1.Click, RightToolStripMenuItem2.Click, ToolStripButton18.Click
+        RichTextBox1.SelectionAlignment = HorizontalAlignment.Right
+    End Sub
+
+    Private Sub BulletPointsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BulletPointsToolStripMenuItem1.Click, BulletPointsToolStripMenuItem2.Click, ToolStripButton23.Click
+        RichTextBox1.SelectionBullet = True
+    End Sub
+
+    Private Sub BulletPointsOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BulletPointsOffToolStripMenuItem.Click, ToolStripButton24.Click
+        RichTextBox1.SelectionBullet = False
+    End Sub
+
+    Private Sub FontToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem1.Click, FontToolStripMenuItem.Click, ToolStripButton20.Click
+        FontDialog1.Font = RichTextBox1.SelectionFont
+        If (FontDialog1.ShowDialog() = DialogResult.OK) Then
+            RichTextBox1.SelectionFont = FontDialog1.Font
+        End If
+    End Sub
+
+    ' The font size items show their size as their text: 8, 10, 12 and 14.
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, ToolStripMenuItem3.Click, ToolStripMenuItem4.Click, ToolStripMenuItem5.Click
+        Dim size As Single = CSng(CType(sender, ToolStripMenuItem).Text)
+        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.FontFamily, size, RichTextBox1.SelectionFont.Style)
+    End Sub
+
+    Private Sub Bold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bold.Click, Italic.Click, Underline.Click
+        Dim style As FontStyle = FontStyle.Bold
+        If sender Is Italic Then style = FontStyle.Italic
+        If sender Is Underline Then style = FontStyle.Underline
+        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Xor style)
+    End Sub
+
+    Private Sub FindToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripMenuItem.Click, ToolStripButton19.Click
+        Dim word As String = InputBox("Find what?", "Find")
+        If word = "" Then
+            Exit Sub
+        End If
+        ' The search goes on from the end of the selection, and selects what it finds.
+        Dim found As Integer = RichTextBox1.Find(word, RichTextBox1.SelectionStart + RichTextBox1.SelectionLength, RichTextBoxFinds.None)
+        If found < 0 Then
+            MsgBox("""" & word & """ was not found.", MsgBoxStyle.Information)
+        Else
+            RichTextBox1.Select(found, word.Length)
+        End If
+    End Sub
+
+    Private Sub FindReplaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindReplaceToolStripMenuItem.Click
+        Dim word As String = InputBox("Find what?", "Find And Replace")
+        If word = "" Then
+            Exit Sub
+        End If
+        Dim replacement As String = InputBox("Replace with?", "Find And Replace")
+        ' Each occurrence is replaced through the selection, so the rest keeps its formatting.
+        Dim found As Integer = RichTextBox1.Find(word, 0, RichTextBoxFinds.None)
+        Do While found >= 0
+            RichTextBox1.Select(found, word.Length)
+            RichTextBox1.SelectedText = replacement
+            found = RichTextBox1.Find(word, found + replacement.Length, RichTextBoxFinds.None)
+        Loop
+    End Sub
+
+    Private Sub PageSetupToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem1.Click
+        ' PageSetupDialog2 works on PrintDocument1, so the next print uses these settings.
+        PageSetupDialog2.ShowDialog()
+    End Sub
+
+    Private Sub RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RToolStripMenuItem.Click
+        Me.Refresh()
+    End Sub
+
+    Private Sub CalculatorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem1.Click
+        Process.Start("calc.exe")
+    End Sub
+
+    Private Sub TaskManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaskManagerToolStripMenuItem.Click
+        Process.Start("taskmgr.exe")
+    End Sub
+
+    Private Sub ControlPanelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControlPanelToolStripMenuItem.Click
+        Process.Start("control.exe")
+    End Sub
+
+    Private Sub LogOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogOffToolStripMenuItem.Click
+        Process.Start("shutdown.exe", "-l")
+    End Sub
+
+    Private Sub RestartToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestartToolStripMenuItem.Click
+        Process.Start("shutdown.exe", "-r")
+    End Sub
+
+    Private Sub BatteryLifeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatteryLifeToolStripMenuItem.Click
+        MsgBox("Battery Life: " & (SystemInformation.PowerStatus.BatteryLifePercent * 100) & "%", MsgBoxStyle.Information)
     End Sub
 End Class

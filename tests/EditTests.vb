@@ -4,26 +4,35 @@ Public Class EditTests
 
     <Fact>
     Public Sub CutCopyAndPasteGoThroughTheClipboard()
-        Editor.RichTextBox1.Text = "hello world"
-        Editor.RichTextBox1.Select(6, 5)
-        Click(Editor.CopyToolStripButton1)
-        Assert.Equal("world", Clipboard.GetText())
-        Click(Editor.CutToolStripButton1)
-        Assert.Equal("hello ", Editor.RichTextBox1.Text)
-        Editor.RichTextBox1.Select(0, 0)
-        Click(Editor.PasteToolStripButton1)
-        Assert.StartsWith("worldhello ", Editor.RichTextBox1.Text)
+        For Each items As ToolStripItem() In {
+                New ToolStripItem() {Editor.CopyToolStripButton1, Editor.CutToolStripButton1, Editor.PasteToolStripButton1},
+                New ToolStripItem() {Editor.CopyToolStripMenuItem2, Editor.CutToolStripMenuItem2, Editor.PasteToolStripMenuItem2}}
+            Editor.RichTextBox1.Text = "hello world"
+            Editor.RichTextBox1.Select(6, 5)
+            Click(items(0))
+            Assert.Equal("world", Clipboard.GetText())
+            Click(items(1))
+            Assert.Equal("hello ", Editor.RichTextBox1.Text)
+            Editor.RichTextBox1.Select(0, 0)
+            Click(items(2))
+            Assert.StartsWith("worldhello ", Editor.RichTextBox1.Text)
+        Next
     End Sub
 
     <Fact>
     Public Sub UndoAndRedoTheLastEdit()
-        Editor.RichTextBox1.Text = "kept"
-        Editor.RichTextBox1.Select(4, 0)
-        Editor.RichTextBox1.SelectedText = " typed"
-        Click(Editor.ToolStripButton10)
-        Assert.Equal("kept", Editor.RichTextBox1.Text)
-        Click(Editor.ToolStripButton11)
-        Assert.Equal("kept typed", Editor.RichTextBox1.Text)
+        For Each items As ToolStripItem() In {
+                New ToolStripItem() {Editor.ToolStripButton10, Editor.ToolStripButton11},
+                New ToolStripItem() {Editor.UndoToolStripMenuItem2, Editor.RedoToolStripMenuItem2}}
+            Editor.RichTextBox1.Text = "kept"
+            Editor.RichTextBox1.ClearUndo()
+            Editor.RichTextBox1.Select(4, 0)
+            Editor.RichTextBox1.SelectedText = " typed"
+            Click(items(0))
+            Assert.Equal("kept", Editor.RichTextBox1.Text)
+            Click(items(1))
+            Assert.Equal("kept typed", Editor.RichTextBox1.Text)
+        Next
     End Sub
 
     <Fact>
@@ -32,6 +41,8 @@ Public Class EditTests
         Assert.False(Editor.ToolStripProgressBar1.Visible)
         Click(Editor.ToolStripButton13)
         Assert.True(Editor.ToolStripProgressBar1.Visible)
+        Click(Editor.ToolStripProgressBar1)
+        Assert.False(Editor.ToolStripProgressBar1.Visible)
     End Sub
 
     <Fact>
@@ -51,17 +62,22 @@ Public Class EditTests
         Using image As New Bitmap(4, 4)
             image.Save(picture, Imaging.ImageFormat.Bmp)
         End Using
-        Click(Editor.InsertPictureToolStripMenuItem, Dialogs.Choose(picture))
-        Assert.Equal("Insert Image", Editor.OpenFileDialog1.Title)
         ' Mono's clipboard keeps no pictures and its RichTextBox shows none: the picture was read,
         ' and the box was readied to take it.
-        Assert.True(Editor.RichTextBox1.EnableAutoDragDrop)
+        For Each item As ToolStripItem In {Editor.InsertPictureToolStripMenuItem, Editor.ToolStripButton15}
+            Editor.RichTextBox1.EnableAutoDragDrop = False
+            Click(item, Dialogs.Choose(picture))
+            Assert.Equal("Insert Image", Editor.OpenFileDialog1.Title)
+            Assert.True(Editor.RichTextBox1.EnableAutoDragDrop)
+        Next
     End Sub
 
     <Fact>
     Public Sub ColourOfTextColoursTheText()
         Click(Editor.ColourOfTextToolStripMenuItem1, Dialogs.Setting(Of ColorDialog)(Sub(d) d.Color = Color.Red))
         Assert.Equal(Color.Red.ToArgb(), Editor.RichTextBox1.ForeColor.ToArgb())
+        Click(Editor.ToolStripButton21, Dialogs.Setting(Of ColorDialog)(Sub(d) d.Color = Color.Blue))
+        Assert.Equal(Color.Blue.ToArgb(), Editor.RichTextBox1.ForeColor.ToArgb())
     End Sub
 
     <Fact>

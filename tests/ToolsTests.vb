@@ -2,6 +2,49 @@
 Public Class ToolsTests
     Inherits UiTest
 
+    Private Declare Function dup Lib "libc" (ByVal fd As Integer) As Integer
+    Private Declare Function dup2 Lib "libc" (ByVal fd As Integer, ByVal fd2 As Integer) As Integer
+    Private Declare Function open Lib "libc" (ByVal path As String, ByVal flags As Integer, ByVal mode As Integer) As Integer
+    Private Declare Function close Lib "libc" (ByVal fd As Integer) As Integer
+
+    ''' <summary>
+    ''' Clicks the item with this process's standard output, which the programs it starts share,
+    ''' sent to a file; returns what was printed there.
+    ''' </summary>
+    Private Function Started(ByVal item As ToolStripItem) As String
+        Dim file As String = Path.Combine(Folder, "started.txt")
+        Dim saved As Integer = dup(1)
+        Dim target As Integer = open(file, &H241, &O644) ' write only, create, truncate
+        dup2(target, 1)
+        close(target)
+        Try
+            Click(item)
+            For waited As Integer = 1 To 50
+                If System.IO.File.ReadAllText(file) <> "" Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+        Finally
+            dup2(saved, 1)
+            close(saved)
+        End Try
+        Return System.IO.File.ReadAllText(file).Trim()
+    End Function
+
+    <Fact>
+    Public Sub WindowsProgramsStartByName()
+        Assert.Equal("calc.exe", Started(Editor.CalculatorToolStripMenuItem1))
+        Assert.Equal("taskmgr.exe", Started(Editor.TaskManagerToolStripMenuItem))
+        Assert.Equal("control.exe", Started(Editor.ControlPanelToolStripMenuItem))
+        Assert.Equal("shutdown.exe -l", Started(Editor.LogOffToolStripMenuItem))
+        Assert.Equal("shutdown.exe -r", Started(Editor.RestartToolStripMenuItem))
+    End Sub
+
+    <Fact>
+    Public Sub BatteryLifeAsksForThePowerStatus()
+        ' Mono does not implement SystemInformation.PowerStatus.
+        Assert.Throws(Of NotImplementedException)(Sub() Click(Editor.BatteryLifeToolStripMenuItem))
+    End Sub
+
     Private Function Opened(Of T As Form)(ByVal item As ToolStripItem) As T
         Click(item)
         Return Application.OpenForms.OfType(Of T)().Single()
