@@ -59,14 +59,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton1.Click
-        ' Yes only saves, and the open dialog appears only when the user answers No.
+        ' Yes saves first; either answer then shows the open dialog.
         Dim result As Integer = MessageBox.Show("Would you like to save?", "Document", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If (result = DialogResult.Yes) Then
             SaveFile()
-        Else
-            OpenFile()
-            Exit Sub
         End If
+        OpenFile()
     End Sub
 
     Private Sub SaveToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton1.Click
@@ -111,13 +109,12 @@ Partial Public Class Form1
             ' If the user wishes to save, then we do so.
             If result = DialogResult.Yes Then
                 SaveFile()
+                RichTextBox1.Clear()
 
                 ' Else we clear the text from the RichTextBox and update the title bar
             Else
                 RichTextBox1.Clear()
                 Me.Text = "Fast Text: New Document"
-
-                Return
             End If
 
             ' if the text was not updated, simply clean the RichTextBox1
@@ -143,6 +140,7 @@ Partial Public Class Form1
 
 
         ' If the file name is not an empty string open it.
+        OpenFileDialog1.FileName = ""
         OpenFileDialog1.ShowDialog()
         ' When no file name is chosen, nothing is loaded and the document stays unchanged.
         If OpenFileDialog1.FileName = "" Then
@@ -203,6 +201,7 @@ Partial Public Class Form1
 
                 Case ".RTF"
                     RichTextBox1.SaveFile(currentFile)
+                    RichTextBox1.Modified = False
                 Case Else
                     Dim writer As New StreamWriter(currentFile)
                     writer.Write(RichTextBox1.Text)
@@ -297,6 +296,7 @@ Partial Public Class Form1
         OpenFileDialog1.FilterIndex = 1
 
         ' If the file name is not an empty string insert the image.
+        OpenFileDialog1.FileName = ""
         OpenFileDialog1.ShowDialog()
         If OpenFileDialog1.FileName = "" Then
             Exit Sub

@@ -70,4 +70,64 @@ Public Class FileTests
         Loop
         Assert.True(Directory.GetFiles(pdfs).Length > before, "no PDF from the printer stand-in")
     End Sub
+
+    <Fact>
+    Public Sub OpenAnsweredYesSavesThenOpens()
+        Dim first As String = Write("g.txt", "first")
+        Dim second As String = Write("h.txt", "second")
+        Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(first))
+        Editor.RichTextBox1.Text = "first, edited"
+        Click(Editor.OpenToolStripButton1, Dialogs.Press("Yes"), Dialogs.Choose(second))
+        Assert.Equal("first, edited", System.IO.File.ReadAllText(first))
+        Assert.Equal("second", Editor.RichTextBox1.Text)
+        Assert.Equal("Fast Text: " & second, Editor.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NewWithUnsavedChangesEndsInAnEmptyDocumentWithNoName()
+        For Each answer As String In {"Yes", "No"}
+            Dim file As String = Write("i.txt", "on disk")
+            Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+            Editor.RichTextBox1.Text = "changed"
+            Editor.RichTextBox1.Modified = True
+            Assert.Equal({"The current document has not been saved, would you like to save?"}, Click(Editor.NewToolStripButton1, Dialogs.Press(answer)))
+            Assert.Equal(If(answer = "Yes", "changed", "on disk"), System.IO.File.ReadAllText(file))
+            Assert.Equal("", Editor.RichTextBox1.Text)
+            Assert.Equal("Fast Text: New Document", Editor.Text)
+            ' With no file name, Save asks for one rather than writing over the old file.
+            Editor.RichTextBox1.Text = "new document"
+            Assert.Equal({"Fast Text - Save File"}, Click(Editor.SaveToolStripButton1, Dialogs.Press("Cancel")))
+            Assert.Equal(If(answer = "Yes", "changed", "on disk"), System.IO.File.ReadAllText(file))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ASavedDocumentCountsAsUnmodified()
+        For Each name As String In {"j.rtf", "k.txt"}
+            Dim file As String = Write(name, "{\rtf1 x}")
+            Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+            Editor.RichTextBox1.Text = "changed"
+            Editor.RichTextBox1.Modified = True
+            Click(Editor.SaveToolStripButton1)
+            Assert.Empty(Click(Editor.NewToolStripButton1))
+            Assert.Equal("", Editor.RichTextBox1.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CancellingTheOpenDialogLoadsNothing()
+        Dim file As String = Write("l.txt", "on disk")
+        Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+        Editor.RichTextBox1.Text = "edited since"
+        Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Press("Cancel"))
+        Assert.Equal("edited since", Editor.RichTextBox1.Text)
+        Dim picture As String = Path.Combine(Folder, "m.bmp")
+        Using image As New Bitmap(4, 4)
+            image.Save(picture, Imaging.ImageFormat.Bmp)
+        End Using
+        Click(Editor.InsertPictureToolStripMenuItem, Dialogs.Choose(picture))
+        Editor.RichTextBox1.EnableAutoDragDrop = False
+        Click(Editor.InsertPictureToolStripMenuItem, Dialogs.Press("Cancel"))
+        Assert.False(Editor.RichTextBox1.EnableAutoDragDrop)
+    End Sub
 End Class
