@@ -58,10 +58,7 @@ Public Class EditTests
 
     <Fact>
     Public Sub InsertPictureReadsThePicture()
-        Dim picture As String = Path.Combine(Folder, "p.bmp")
-        Using image As New Bitmap(4, 4)
-            image.Save(picture, Imaging.ImageFormat.Bmp)
-        End Using
+        Dim picture As String = WritePicture("p.bmp")
         ' Mono's clipboard keeps no pictures and its RichTextBox shows none: the picture was read,
         ' and the box was readied to take it.
         For Each item As ToolStripItem In {Editor.InsertPictureToolStripMenuItem, Editor.ToolStripButton15}

@@ -2,6 +2,10 @@
 Public Class FileTests
     Inherits UiTest
 
+    Private Function OpenWithoutSaving(ByVal file As String) As List(Of String)
+        Return Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+    End Function
+
     <Fact>
     Public Sub NewClearsTheDocument()
         Editor.RichTextBox1.Text = "old text"
@@ -14,12 +18,12 @@ Public Class FileTests
     <Fact>
     Public Sub OpenReadsRichTextAndPlainText()
         Dim rtf As String = Write("a.rtf", "{\rtf1\ansi {\b bold} plain}")
-        Dim shown As List(Of String) = Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(rtf))
+        Dim shown As List(Of String) = OpenWithoutSaving(rtf)
         Assert.Equal("Would you like to save?", shown(0))
         Assert.Equal("bold plain", Editor.RichTextBox1.Text)
         Assert.Equal("Fast Text: " & rtf, Editor.Text)
         Dim txt As String = Write("b.txt", "{\rtf1 shown as it is}")
-        Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(txt))
+        OpenWithoutSaving(txt)
         Assert.Equal("{\rtf1 shown as it is}", Editor.RichTextBox1.Text)
         Assert.False(Editor.RichTextBox1.Modified)
     End Sub
@@ -28,7 +32,7 @@ Public Class FileTests
     Public Sub SaveWritesRichTextOrPlainTextByExtension()
         For Each name As String In {"c.rtf", "d.txt"}
             Dim file As String = Write(name, "{\rtf1 x}")
-            Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+            OpenWithoutSaving(file)
             Editor.RichTextBox1.Text = "saved words"
             Click(Editor.SaveToolStripButton1)
             Dim written As String = System.IO.File.ReadAllText(file)
@@ -75,7 +79,7 @@ Public Class FileTests
     Public Sub OpenAnsweredYesSavesThenOpens()
         Dim first As String = Write("g.txt", "first")
         Dim second As String = Write("h.txt", "second")
-        Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(first))
+        OpenWithoutSaving(first)
         Editor.RichTextBox1.Text = "first, edited"
         Click(Editor.OpenToolStripButton1, Dialogs.Press("Yes"), Dialogs.Choose(second))
         Assert.Equal("first, edited", System.IO.File.ReadAllText(first))
@@ -87,7 +91,7 @@ Public Class FileTests
     Public Sub NewWithUnsavedChangesEndsInAnEmptyDocumentWithNoName()
         For Each answer As String In {"Yes", "No"}
             Dim file As String = Write("i.txt", "on disk")
-            Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+            OpenWithoutSaving(file)
             Editor.RichTextBox1.Text = "changed"
             Editor.RichTextBox1.Modified = True
             Assert.Equal({"The current document has not been saved, would you like to save?"}, Click(Editor.NewToolStripButton1, Dialogs.Press(answer)))
@@ -105,7 +109,7 @@ Public Class FileTests
     Public Sub ASavedDocumentCountsAsUnmodified()
         For Each name As String In {"j.rtf", "k.txt"}
             Dim file As String = Write(name, "{\rtf1 x}")
-            Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+            OpenWithoutSaving(file)
             Editor.RichTextBox1.Text = "changed"
             Editor.RichTextBox1.Modified = True
             Click(Editor.SaveToolStripButton1)
@@ -117,14 +121,11 @@ Public Class FileTests
     <Fact>
     Public Sub CancellingTheOpenDialogLoadsNothing()
         Dim file As String = Write("l.txt", "on disk")
-        Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
+        OpenWithoutSaving(file)
         Editor.RichTextBox1.Text = "edited since"
         Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Press("Cancel"))
         Assert.Equal("edited since", Editor.RichTextBox1.Text)
-        Dim picture As String = Path.Combine(Folder, "m.bmp")
-        Using image As New Bitmap(4, 4)
-            image.Save(picture, Imaging.ImageFormat.Bmp)
-        End Using
+        Dim picture As String = WritePicture("m.bmp")
         Click(Editor.InsertPictureToolStripMenuItem, Dialogs.Choose(picture))
         Editor.RichTextBox1.EnableAutoDragDrop = False
         Click(Editor.InsertPictureToolStripMenuItem, Dialogs.Press("Cancel"))

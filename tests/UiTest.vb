@@ -33,6 +33,14 @@ Public MustInherit Class UiTest
         Return file
     End Function
 
+    Protected Function WritePicture(ByVal name As String) As String
+        Dim file As String = Path.Combine(Folder, name)
+        Using image As New Bitmap(4, 4)
+            image.Save(file, Imaging.ImageFormat.Bmp)
+        End Using
+        Return file
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()
