@@ -83,4 +83,15 @@ Public Class EditTests
         Dim help As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) TypeOf f Is Form3)
         Assert.Equal("Help", help.Text)
     End Sub
+
+    <Fact>
+    Public Sub CutAndCopyNeedASelection()
+        Clipboard.SetText("before")
+        Editor.RichTextBox1.Text = "text"
+        Editor.RichTextBox1.Select(2, 0)
+        Click(Editor.CutToolStripButton1)
+        Click(Editor.CopyToolStripButton1)
+        Assert.Equal("before", Clipboard.GetText())
+        Assert.Equal("text", Editor.RichTextBox1.Text)
+    End Sub
 End Class

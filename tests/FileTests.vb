@@ -131,4 +131,23 @@ Public Class FileTests
         Click(Editor.InsertPictureToolStripMenuItem, Dialogs.Press("Cancel"))
         Assert.False(Editor.RichTextBox1.EnableAutoDragDrop)
     End Sub
+
+    <Fact>
+    Public Sub OnlyAnRtfExtensionInAnyCaseOpensAsRichText()
+        OpenWithoutSaving(Write("n.Rtf", "{\rtf1 rich}"))
+        Assert.Equal("rich", Editor.RichTextBox1.Text)
+        OpenWithoutSaving(Write("o.htm", "<b>tags</b>"))
+        Assert.Equal("<b>tags</b>", Editor.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EachPrintStartsFromTheFirstCharacterAndCancelPrintsNothing()
+        Dim pages As Integer = 0
+        AddHandler Editor.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
+        Editor.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 100).Select(Function(i) "Line " & i))
+        Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
+        Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
+        Click(Editor.PrintToolStripButton1, Dialogs.Press("Cancel"))
+        Assert.Equal(4, pages)
+    End Sub
 End Class

@@ -103,4 +103,18 @@ Public Class ToolsTests
         raise.Invoke(register.ComboBox16, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
         Assert.Equal("P", register.ComboBox16.Text)
     End Sub
+
+    <Fact>
+    Public Sub RegestryCancelledDialogsLeaveBoxesAndFilesAlone()
+        Dim register As Form10 = Opened(Of Form10)(Editor.FastTextToolStripMenuItem)
+        register.RichTextBox1.Text = "Ann"
+        Using New Dialogs(Dialogs.Press("Cancel"))
+            register.OpenToolStripButton.PerformClick()
+        End Using
+        Assert.Equal("Ann", register.RichTextBox1.Text)
+        Using New Dialogs(Dialogs.Press("Cancel"))
+            register.SaveToolStripButton.PerformClick()
+        End Using
+        Assert.Empty(Directory.GetFiles(Folder))
+    End Sub
 End Class
