@@ -1,9 +1,5 @@
 ' Stand-in for the outside RichTextBoxPrintCtrl control, which is not to be had here: a RichTextBox
 ' that prints its own text, page by page, in its own font and colour.
-Imports System.Drawing
-Imports System.Drawing.Printing
-Imports System.Windows.Forms
-
 Namespace RichTextBoxPrintCtrl.vb.RichTextBoxPrintCtrl
     Public Class RichTextBoxPrintCtrl
         Inherits RichTextBox
@@ -12,7 +8,7 @@ Namespace RichTextBoxPrintCtrl.vb.RichTextBoxPrintCtrl
         ''' Draws the text from charFrom up to charTo within e.MarginBounds, as much as fits, and
         ''' returns the index of the first character not drawn (charTo when all fit).
         ''' </summary>
-        Public Function Print(ByVal charFrom As Integer, ByVal charTo As Integer, ByVal e As PrintPageEventArgs) As Integer
+        Public Function Print(ByVal charFrom As Integer, ByVal charTo As Integer, ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Integer
             Dim part As String = Text.Substring(charFrom, charTo - charFrom)
             Dim fitted, lines As Integer
             Dim area As New SizeF(e.MarginBounds.Width, e.MarginBounds.Height)
