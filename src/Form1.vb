@@ -42,6 +42,8 @@ Partial Public Class Form1
     Private currentFile As String = ""
     ' The character offset where the next printed page starts.
     Private checkPrint As Integer
+    ' The kinds of file that Open and Save As offer.
+    Private Const documentFilter As String = "Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
 
     Public Function print(ByVal charfrom As Integer, ByVal Charto As Integer, ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Integer
         Return RichTextBox1.Print(charfrom, Charto, e)
@@ -134,7 +136,7 @@ Partial Public Class Form1
         ' Configure the OpenFileDialog1 to pick rich text, text and HTML files
         OpenFileDialog1.Title = "Fast Text - Open File"
         OpenFileDialog1.DefaultExt = "rtf"
-        OpenFileDialog1.Filter = "Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
+        OpenFileDialog1.Filter = documentFilter
         ' FilterIndex is 1-based, so 1 preselects the Rich Text Files entry.
         OpenFileDialog1.FilterIndex = 1
 
@@ -343,7 +345,7 @@ Partial Public Class Form1
 
     Private Sub SaveAsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem1.Click
         SaveFileDialog1.Title = "Fast Text - Save File"
-        SaveFileDialog1.Filter = "Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
+        SaveFileDialog1.Filter = documentFilter
         If (SaveFileDialog1.ShowDialog() = DialogResult.OK) Then
             currentFile = SaveFileDialog1.FileName
             SaveFile()

@@ -79,9 +79,7 @@ Public Class EditTests
 
     <Fact>
     Public Sub HelpTopicsShowsTheHelpWindow()
-        Click(Editor.ToolStripButton14)
-        Dim help As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) TypeOf f Is Form3)
-        Assert.Equal("Help", help.Text)
+        Assert.Equal("Help", Opened(Of Form3)(Editor.ToolStripButton14).Text)
     End Sub
 
     <Fact>

@@ -2,6 +2,8 @@
 Public Class FileTests
     Inherits UiTest
 
+    Private Shared ReadOnly LongerThanAPage As String = String.Join(vbLf, Enumerable.Range(1, 100).Select(Function(i) "Line " & i))
+
     Private Function OpenWithoutSaving(ByVal file As String) As List(Of String)
         Return Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
     End Function
@@ -64,7 +66,7 @@ Public Class FileTests
         Dim before As Integer = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs).Length, 0)
         Dim pages As New List(Of Integer)
         AddHandler Editor.PrintDocument1.PrintPage, Sub(sender, e) pages.Add(pages.Count + 1)
-        Editor.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 100).Select(Function(i) "Line " & i))
+        Editor.RichTextBox1.Text = LongerThanAPage
         Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
         Assert.Equal({1, 2}, pages)
         Dim waited As Integer = 0
@@ -144,7 +146,7 @@ Public Class FileTests
     Public Sub EachPrintStartsFromTheFirstCharacterAndCancelPrintsNothing()
         Dim pages As Integer = 0
         AddHandler Editor.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
-        Editor.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 100).Select(Function(i) "Line " & i))
+        Editor.RichTextBox1.Text = LongerThanAPage
         Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
         Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
         Click(Editor.PrintToolStripButton1, Dialogs.Press("Cancel"))

@@ -45,11 +45,6 @@ Public Class ToolsTests
         Assert.Throws(Of NotImplementedException)(Sub() Click(Editor.BatteryLifeToolStripMenuItem))
     End Sub
 
-    Private Function Opened(Of T As Form)(ByVal item As ToolStripItem) As T
-        Click(item)
-        Return Application.OpenForms.OfType(Of T)().Single()
-    End Function
-
     <Fact>
     Public Sub ConvertCmToInches()
         Dim converter As Form5 = Opened(Of Form5)(Editor.ConvertCmToInchesToolStripMenuItem)

@@ -27,6 +27,12 @@ Public MustInherit Class UiTest
         End Using
     End Function
 
+    ''' <summary>Clicks the item and returns the form of that type that it opened.</summary>
+    Friend Function Opened(Of T As Form)(ByVal item As ToolStripItem) As T
+        Click(item)
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
     Protected Function Write(ByVal name As String, ByVal text As String) As String
         Dim file As String = Path.Combine(Folder, name)
         System.IO.File.WriteAllText(file, text)
