@@ -2,8 +2,6 @@
 Public Class FileTests
     Inherits UiTest
 
-    Private Shared ReadOnly LongerThanAPage As String = String.Join(vbLf, Enumerable.Range(1, 100).Select(Function(i) "Line " & i))
-
     Private Function OpenWithoutSaving(ByVal file As String) As List(Of String)
         Return Click(Editor.OpenToolStripButton1, Dialogs.Press("No"), Dialogs.Choose(file))
     End Function
@@ -62,19 +60,11 @@ Public Class FileTests
 
     <Fact>
     Public Sub PrintPagesThroughALongDocument()
-        Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
-        Dim before As Integer = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs).Length, 0)
         Dim pages As New List(Of Integer)
         AddHandler Editor.PrintDocument1.PrintPage, Sub(sender, e) pages.Add(pages.Count + 1)
-        Editor.RichTextBox1.Text = LongerThanAPage
-        Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
+        Editor.RichTextBox1.Lines = LongerThanAPage
+        Assert.Equal(LongerThanAPage, PrintedLines())
         Assert.Equal({1, 2}, pages)
-        Dim waited As Integer = 0
-        Do While waited < 100 AndAlso (Not Directory.Exists(pdfs) OrElse Directory.GetFiles(pdfs).Length = before)
-            Threading.Thread.Sleep(100)
-            waited += 1
-        Loop
-        Assert.True(Directory.GetFiles(pdfs).Length > before, "no PDF from the printer stand-in")
     End Sub
 
     <Fact>
@@ -146,7 +136,7 @@ Public Class FileTests
     Public Sub EachPrintStartsFromTheFirstCharacterAndCancelPrintsNothing()
         Dim pages As Integer = 0
         AddHandler Editor.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
-        Editor.RichTextBox1.Text = LongerThanAPage
+        Editor.RichTextBox1.Lines = LongerThanAPage
         Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
         Click(Editor.PrintToolStripButton1, Dialogs.Press("OK"))
         Click(Editor.PrintToolStripButton1, Dialogs.Press("Cancel"))

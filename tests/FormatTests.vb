@@ -116,6 +116,8 @@ Public Class FormatTests
                                                        Dialogs.Press("OK")(d)
                                                    End Sub)
         Assert.True(Editor.PrintDocument1.DefaultPageSettings.Landscape)
+        Editor.RichTextBox1.Lines = LongerThanAPage
+        Assert.Equal(LongerThanAPage, PrintedLines())
     End Sub
 
     <Fact>

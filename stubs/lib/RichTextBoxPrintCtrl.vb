@@ -11,10 +11,14 @@ Namespace RichTextBoxPrintCtrl.vb.RichTextBoxPrintCtrl
         Public Function Print(ByVal charFrom As Integer, ByVal charTo As Integer, ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Integer
             Dim part As String = Text.Substring(charFrom, charTo - charFrom)
             Dim fitted, lines As Integer
-            Dim area As New SizeF(e.MarginBounds.Width, e.MarginBounds.Height)
-            e.Graphics.MeasureString(part, Font, area, StringFormat.GenericDefault, fitted, lines)
-            Using brush As New SolidBrush(ForeColor)
-                e.Graphics.DrawString(part.Substring(0, fitted), Font, brush, e.MarginBounds, StringFormat.GenericDefault)
+            ' In the printer's Display unit Mono measures more lines into the margins than it then
+            ' draws there, so both are done in points (MarginBounds is in hundredths of an inch).
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            Dim margins As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+            ' LineLimit leaves a line that would be cut by the bottom margin to the next page.
+            Using brush As New SolidBrush(ForeColor), format As New StringFormat(StringFormatFlags.LineLimit)
+                e.Graphics.MeasureString(part, Font, margins.Size, format, fitted, lines)
+                e.Graphics.DrawString(part.Substring(0, fitted), Font, brush, margins, format)
             End Using
             Return charFrom + fitted
         End Function
