@@ -61,10 +61,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton1.Click
-        ' Yes saves first; either answer then shows the open dialog.
+        ' Yes saves first; either answer then shows the open dialog, unless a Save As was cancelled.
         Dim result As Integer = MessageBox.Show("Would you like to save?", "Document", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If (result = DialogResult.Yes) Then
             SaveFile()
+            If RichTextBox1.Modified Then Exit Sub
         End If
         OpenFile()
     End Sub
@@ -111,6 +112,8 @@ Partial Public Class Form1
             ' If the user wishes to save, then we do so.
             If result = DialogResult.Yes Then
                 SaveFile()
+                ' A cancelled Save As leaves the document modified, and then it is kept.
+                If RichTextBox1.Modified Then Exit Sub
                 RichTextBox1.Clear()
 
                 ' Else we clear the text from the RichTextBox and update the title bar

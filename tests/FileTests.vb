@@ -77,6 +77,12 @@ Public Class FileTests
         Assert.Equal("first, edited", System.IO.File.ReadAllText(first))
         Assert.Equal("second", Editor.RichTextBox1.Text)
         Assert.Equal("Fast Text: " & second, Editor.Text)
+        ' Yes, then a cancelled Save As, opens nothing over the unsaved document.
+        Click(Editor.NewToolStripButton1)
+        Editor.RichTextBox1.Text = "unsaved"
+        Editor.RichTextBox1.Modified = True
+        Assert.Equal({"Would you like to save?", "Fast Text - Save File"}, Click(Editor.OpenToolStripButton1, Dialogs.Press("Yes"), Dialogs.Press("Cancel"), Dialogs.Choose(first)))
+        Assert.Equal("unsaved", Editor.RichTextBox1.Text)
     End Sub
 
     <Fact>
@@ -95,6 +101,10 @@ Public Class FileTests
             Assert.Equal({"Fast Text - Save File"}, Click(Editor.SaveToolStripButton1, Dialogs.Press("Cancel")))
             Assert.Equal(If(answer = "Yes", "changed", "on disk"), System.IO.File.ReadAllText(file))
         Next
+        ' Yes, then a cancelled Save As, keeps the unsaved document.
+        Editor.RichTextBox1.Modified = True
+        Click(Editor.NewToolStripButton1, Dialogs.Press("Yes"), Dialogs.Press("Cancel"))
+        Assert.Equal("new document", Editor.RichTextBox1.Text)
     End Sub
 
     <Fact>
