@@ -158,7 +158,12 @@ Partial Public Class Form1
 
         Select Case strfilter
             Case ".RTF"
-                RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
+                Try
+                    RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
+                Catch ex As Exception
+                    MsgBox("The file could not be opened: " & ex.Message, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End Try
             ' Every other extension, including .htm and .txt, is read as plain text, so HTML
             ' markup shows as raw tags.
             Case Else
@@ -166,8 +171,9 @@ Partial Public Class Form1
                 Try
                     reader = New StreamReader(OpenFileDialog1.FileName)
                 Catch ex As Exception
-                    ' If the file cannot be opened, the current document, file name and title stay
-                    ' as they were.
+                    ' If the file cannot be opened, the user is told, and the current document, file
+                    ' name and title stay as they were.
+                    MsgBox("The file could not be opened: " & ex.Message, MsgBoxStyle.Exclamation)
                     Exit Sub
                 End Try
                 RichTextBox1.Text = reader.ReadToEnd()
@@ -205,10 +211,22 @@ Partial Public Class Form1
             Select Case strfilter
 
                 Case ".RTF"
-                    RichTextBox1.SaveFile(currentFile)
+                    Try
+                        RichTextBox1.SaveFile(currentFile)
+                    Catch ex As Exception
+                        ' If the file cannot be written, the document stays modified.
+                        MsgBox("The file could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+                        Exit Sub
+                    End Try
                     RichTextBox1.Modified = False
                 Case Else
-                    Dim writer As New StreamWriter(currentFile)
+                    Dim writer As StreamWriter
+                    Try
+                        writer = New StreamWriter(currentFile)
+                    Catch ex As Exception
+                        MsgBox("The file could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+                        Exit Sub
+                    End Try
                     writer.Write(RichTextBox1.Text)
                     writer.Close()
                     writer = Nothing
@@ -322,7 +340,7 @@ Partial Public Class Form1
             End If
             RichTextBox1.EnableAutoDragDrop = True
         Catch ex As Exception
-
+            MsgBox("The picture could not be inserted.", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 

@@ -26,6 +26,12 @@ Public Class FileTests
         OpenWithoutSaving(txt)
         Assert.Equal("{\rtf1 shown as it is}", Editor.RichTextBox1.Text)
         Assert.False(Editor.RichTextBox1.Modified)
+        ' A file that another program holds is not read: the user is told, and the document stays.
+        Dim locked As String = Write("p.rtf", "{\rtf1 locked}")
+        Using holder As New FileStream(locked, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Assert.StartsWith("The file could not be opened: ", OpenWithoutSaving(locked).Last())
+        End Using
+        Assert.Equal("{\rtf1 shown as it is}", Editor.RichTextBox1.Text)
     End Sub
 
     <Fact>
@@ -43,6 +49,13 @@ Public Class FileTests
                 Assert.Equal("saved words", written)
             End If
             Assert.Equal("Fast Text " & file, Editor.Text)
+            ' A file that another program holds is not written: the user is told, and the
+            ' document stays unsaved.
+            Editor.RichTextBox1.Modified = True
+            Using holder As New FileStream(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                Assert.StartsWith("The file could not be saved: ", Click(Editor.SaveToolStripButton1).Single())
+            End Using
+            Assert.True(Editor.RichTextBox1.Modified)
         Next
     End Sub
 
