@@ -189,7 +189,7 @@ Partial Public Class Form1
         RichTextBox1.Modified = False
 
         ' Display the file name on the window's title bar
-        Me.Text = "Fast Text: " & currentFile.ToString()
+        Me.Text = "Fast Text: " & currentFile
 
     End Sub
 
@@ -237,7 +237,7 @@ Partial Public Class Form1
         End If
 
         ' Display the file name on the window's title bar
-        Me.Text = "Fast Text " & currentFile.ToString()
+        Me.Text = "Fast Text " & currentFile
 
     End Sub
 
@@ -327,11 +327,9 @@ Partial Public Class Form1
 
 
         Try
-            Dim FileName As String = OpenFileDialog1.FileName
             ' The picture goes in through the clipboard, so whatever the user had copied before is
             ' replaced by this image.
-            Dim ImageI As Image = Image.FromFile(FileName)
-            Clipboard.SetDataObject(ImageI)
+            Clipboard.SetDataObject(Image.FromFile(OpenFileDialog1.FileName))
             Dim DataFormat As DataFormats.Format = DataFormats.GetFormat(DataFormats.Bitmap)
             ' Pasting in the Bitmap format puts the image in as an embedded picture rather than as
             ' text.
