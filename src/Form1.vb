@@ -151,12 +151,12 @@ Partial Public Class Form1
         If OpenFileDialog1.FileName = "" Then
             Exit Sub
         End If
-        Dim strfilter As String = System.IO.Path.GetExtension(OpenFileDialog1.FileName)
+        Dim extension As String = System.IO.Path.GetExtension(OpenFileDialog1.FileName)
         ' Upper-casing makes the extension match case-insensitive, so "notes.Rtf" loads as rich
         ' text, while a name with no extension falls to plain text.
-        strfilter = strfilter.ToUpper()
+        extension = extension.ToUpper()
 
-        Select Case strfilter
+        Select Case extension
             Case ".RTF"
                 Try
                     RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
@@ -205,10 +205,10 @@ Partial Public Class Form1
         Else
             ' Only a .rtf extension keeps formatting; any other extension is written as plain
             ' text.
-            Dim strfilter As String = System.IO.Path.GetExtension(currentFile)
-            strfilter = strfilter.ToUpper()
+            Dim extension As String = System.IO.Path.GetExtension(currentFile)
+            extension = extension.ToUpper()
 
-            Select Case strfilter
+            Select Case extension
 
                 Case ".RTF"
                     Try
